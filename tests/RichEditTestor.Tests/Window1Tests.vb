@@ -70,7 +70,6 @@ Public Class Window1Tests
             Dim timer = GetType(RichEditTestor.Window1).GetProperty("Timer1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(w)
             For i = 0 To 2
                 w.Controls(Editors(i)).Text = Editors(i)
-                Dim last = i
                 w.Controls(Fields(i)).Text = ""
             Next
             Raise(timer, "OnTick", EventArgs.Empty)
