@@ -3,7 +3,7 @@
 ''' Text into the matching read-only field.
 ''' </summary>
 Public Class Window1
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles chkUserTimer.CheckedChanged
+    Private Sub chkUserTimer_CheckedChanged(sender As Object, e As EventArgs) Handles chkUserTimer.CheckedChanged
 
     End Sub
 
